@@ -91,10 +91,10 @@ Public Class Settings
     Private Sub UCCB_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UCCB.SelectionChangeCommitted
         ' CArray is refreshed only after this check, so it still holds the letters from before
         ' this pick. The second test lets the slot's own letter through. On a clash the box goes
-        ' back to the saved letter, not the previous pick.
+        ' back to the letter it held before this pick.
         If CArray.Contains(UCCB.Text) And CArray(0) <> UCCB.Text Then
             MsgBox("You cannot select the same shortcut for multiple functions.", MsgBoxStyle.Information, "Change Case Excel-AddIn")
-            UCCB.Text = OldArray(0)
+            UCCB.Text = CArray(0)
         End If
 
         GetCurrentValues()
@@ -104,7 +104,7 @@ Public Class Settings
     Private Sub LCCB_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LCCB.SelectionChangeCommitted
         If CArray.Contains(LCCB.Text) And CArray(1) <> LCCB.Text Then
             MsgBox("You cannot select the same shortcut for multiple functions.", MsgBoxStyle.Information, "Change Case Excel-AddIn")
-            LCCB.Text = OldArray(1)
+            LCCB.Text = CArray(1)
         End If
 
         GetCurrentValues()
@@ -114,7 +114,7 @@ Public Class Settings
     Private Sub PCCB_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCCB.SelectionChangeCommitted
         If CArray.Contains(PCCB.Text) And CArray(2) <> PCCB.Text Then
             MsgBox("You cannot select the same shortcut for multiple functions.", MsgBoxStyle.Information, "Change Case Excel-AddIn")
-            PCCB.Text = OldArray(2)
+            PCCB.Text = CArray(2)
         End If
 
         GetCurrentValues()
@@ -124,7 +124,7 @@ Public Class Settings
     Private Sub SCCB_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SCCB.SelectionChangeCommitted
         If CArray.Contains(SCCB.Text) And CArray(3) <> SCCB.Text Then
             MsgBox("You cannot select the same shortcut for multiple functions.", MsgBoxStyle.Information, "Change Case Excel-AddIn")
-            SCCB.Text = OldArray(3)
+            SCCB.Text = CArray(3)
         End If
 
         GetCurrentValues()
@@ -134,7 +134,7 @@ Public Class Settings
     Private Sub TCCB_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TCCB.SelectionChangeCommitted
         If CArray.Contains(TCCB.Text) And CArray(4) <> TCCB.Text Then
             MsgBox("You cannot select the same shortcut for multiple functions.", MsgBoxStyle.Information, "Change Case Excel-AddIn")
-            TCCB.Text = OldArray(4)
+            TCCB.Text = CArray(4)
         End If
 
         GetCurrentValues()
