@@ -29,31 +29,13 @@ Public Class Settings
     ''' </summary>
     Dim OldArray(5)
     Dim CArray(5)
-    Dim NewArray(5)
 
     Public Sub GetCurrentValues()
-        Dim UCC = UCCB.Text
-        Dim LCC = LCCB.Text
-        Dim PCC = PCCB.Text
-        Dim SCC = SCCB.Text
-        Dim TCC = TCCB.Text
-        Dim ESC = ESCB.Checked
-
-        CArray = {UCC, LCC, PCC, SCC, TCC, ESC}
+        CArray = {UCCB.Text, LCCB.Text, PCCB.Text, SCCB.Text, TCCB.Text, ESCB.Checked}
     End Sub
 
     Public Sub GetOldValues()
-        Dim UCO = My.Settings.UCSC
-        Dim LCO = My.Settings.LCSC
-        Dim PCO = My.Settings.PCSC
-        Dim SCO = My.Settings.SCSC
-        Dim TCO = My.Settings.TCSC
-        Dim ESO = My.Settings.EnableShortcuts
-
-        OldArray = {UCO, LCO, PCO, SCO, TCO, ESO}
-
-        Dim CombinedValue = UCO & LCO & PCO & SCO & TCO & ESO
-
+        OldArray = {My.Settings.UCSC, My.Settings.LCSC, My.Settings.PCSC, My.Settings.SCSC, My.Settings.TCSC, My.Settings.EnableShortcuts}
     End Sub
 
     Public Sub SetValues()
