@@ -184,13 +184,12 @@ Public Class Settings
 
         ' "+^{X}" means Ctrl+Shift+X. OnKey with one argument gives the key back to Excel. The old
         ' letters are released first; otherwise a letter that was changed would stay blocked.
-        For i As Object = 0 To 4 Step 1
-            xlApp.OnKey("+^{" & (OldArray(i)) & "}")
+        For i As Integer = 0 To 4
+            xlApp.OnKey("+^{" & OldArray(i) & "}")
         Next
 
         If My.Settings.EnableShortcuts = True Then
             KeyboardHooking.SetHook()
-            xlApp = Globals.CC.Application
             ' An empty procedure name makes Excel do nothing for these keys.
             xlApp.OnKey("+^{" & My.Settings.UCSC & "}", "")
             xlApp.OnKey("+^{" & My.Settings.LCSC & "}", "")
@@ -199,7 +198,6 @@ Public Class Settings
             xlApp.OnKey("+^{" & My.Settings.TCSC & "}", "")
         ElseIf My.Settings.EnableShortcuts = False Then
             KeyboardHooking.ReleaseHook()
-            xlApp = Globals.CC.Application
             ' These keys go back to Excel's normal behaviour while shortcuts are off.
             xlApp.OnKey("+^{" & My.Settings.UCSC & "}")
             xlApp.OnKey("+^{" & My.Settings.LCSC & "}")
