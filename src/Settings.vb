@@ -129,7 +129,7 @@ Public Class Settings
         Label2.Enabled = False
         Label3.Enabled = False
         Label4.Enabled = False
-        TCLabel.Enabled = False
+        Label7.Enabled = False
         UCLabel.Enabled = False
         LCLabel.Enabled = False
         PCLabel.Enabled = False
@@ -148,7 +148,7 @@ Public Class Settings
         Label2.Enabled = True
         Label3.Enabled = True
         Label4.Enabled = True
-        TCLabel.Enabled = True
+        Label7.Enabled = True
         UCLabel.Enabled = True
         LCLabel.Enabled = True
         PCLabel.Enabled = True
